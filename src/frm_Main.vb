@@ -98,7 +98,8 @@ L1: 'Fehler angezeigt wird ist wie folgt
 			'Senden des Files Zeile für Zeile
 			Dim EingabeZeile As String = ""
 			If txt_Senden.Lines.Length > 0 Then
-				EingabeZeile = txt_Senden.Lines(txt_Senden.GetLineFromCharIndex(txt_Senden.GetFirstCharIndexOfCurrentLine))
+				' Mono counts TextBox lines from 1, .NET from 0: the line of char 0 is the first.
+				EingabeZeile = txt_Senden.Lines(txt_Senden.GetLineFromCharIndex(txt_Senden.GetFirstCharIndexOfCurrentLine) - txt_Senden.GetLineFromCharIndex(0))
 			End If
 			' WriteLine adds SerialPort.NewLine and encodes the text with the system ANSI code
 			' page set on open.
