@@ -192,8 +192,14 @@ L1: 'Fehler angezeigt wird ist wie folgt
     'Datenverkehr im Kommunikationsbildschirm anzeigen
     Private Sub SerialPort1_DataReceived(ByVal sender As Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs) Handles SerialPort1.DataReceived
         ' DataReceived runs on a thread-pool thread, not the UI thread. ReadLine blocks until the
-        ' NewLine text arrives and returns the line without it.
-        Dim Zeile As String = SerialPort1.ReadLine 'Streamreader
+        ' NewLine text arrives and returns the line without it. If the port is closed before the
+        ' line is complete, ReadLine throws and the unfinished line is dropped.
+        Dim Zeile As String
+        Try
+            Zeile = SerialPort1.ReadLine 'Streamreader
+        Catch When Not SerialPort1.IsOpen
+            Exit Sub
+        End Try
         ' Controls may only be touched on the UI thread, so the text is passed through Invoke,
         ' which waits until Daten_Einlesen has run there.
         txt_Empfangen.Invoke(New TextBoxUpdateDel(AddressOf Daten_Einlesen), Zeile) 'Delegate, Einlesedaten holen

@@ -1,10 +1,10 @@
 ' Stand-in for System.IO.Ports.SerialPort, built only where the build is not on Windows
 ' (see src/RS232.vbproj). These machines have no serial device, and Mono's SerialPort cannot
 ' set DiscardNull and never raises DataReceived. This class stands for a machine with two
-' ports, COM1 and COM2, each with an RS-232 loopback plug on it: what is sent comes straight
-' back (TX to RX), RTS drives CTS, and DTR drives DSR and DCD. The compiler takes this class
-' over System.dll's of the same full name; Parity, StopBits, Handshake and the event types
-' stay System.dll's. Only the members that the program calls are here.
+' ports, COM1 and COM2, each with an RS-232 loopback plug on it: what is sent comes back
+' (TX to RX) at the baud rate, RTS drives CTS, and DTR drives DSR and DCD. The compiler takes
+' this class over System.dll's of the same full name; Parity, StopBits, Handshake and the
+' event types stay System.dll's. Only the members that the program calls are here.
 Namespace Global.System.IO.Ports
     Public Class SerialPort
         Inherits ComponentModel.Component
@@ -109,17 +109,26 @@ Namespace Global.System.IO.Ports
             End SyncLock
         End Sub
 
-        ' The line goes out through the plug and comes straight back; DataReceived is then
-        ' raised on a thread-pool thread, as on Windows.
+        ' The line goes out through the plug and comes back a byte at a time, 10 bits a byte at
+        ' the baud rate; once the first byte is back, DataReceived is raised on a thread-pool
+        ' thread, as on Windows. Bytes still on the wire when the port closes are lost.
         Public Sub WriteLine(ByVal text As String)
             MustBeOpen()
-            SyncLock Plug
-                Plug.AddRange(Encoding.GetBytes(text & NewLine))
-                Threading.Monitor.PulseAll(Plug)
-            End SyncLock
+            Dim bytes As Byte() = Encoding.GetBytes(text & NewLine)
             ' The event arguments have no public constructor.
             Dim args As SerialDataReceivedEventArgs = CType(Activator.CreateInstance(GetType(SerialDataReceivedEventArgs), Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, Nothing, New Object() {SerialData.Chars}, Nothing), SerialDataReceivedEventArgs)
-            Threading.ThreadPool.QueueUserWorkItem(Sub(state) RaiseEvent DataReceived(Me, args))
+            Threading.ThreadPool.QueueUserWorkItem(
+                Sub(state)
+                    For i As Integer = 0 To bytes.Length - 1
+                        Threading.Thread.Sleep(10000 \ BaudRate)
+                        SyncLock Plug
+                            If Not _IsOpen Then Return
+                            Plug.Add(bytes(i))
+                            Threading.Monitor.PulseAll(Plug)
+                        End SyncLock
+                        If i = 0 Then Threading.ThreadPool.QueueUserWorkItem(Sub(s) RaiseEvent DataReceived(Me, args))
+                    Next
+                End Sub)
         End Sub
 
         ' Waits until a whole line has come back and returns it without NewLine.
