@@ -12,10 +12,10 @@ Friend Class frm_Main
 		frm_Settings.ShowDialog()
     End Sub
 	Private Sub cmd_Open_Port_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmd_Open_Port.Click
-		' Any error from here on jumps to L1. This includes setting PortName or the buffer sizes
+		' Any error from here on jumps to Fehler. This includes setting PortName or the buffer sizes
 		' while the port is already open, a non-numeric baud rate or stop bit text, and a failing
 		' Open. Properties set before the error keep their new values.
-		On Error GoTo L1
+		On Error GoTo Fehler
 		'Com_Port Konfigurieren
 		SerialPort1.PortName = frm_Settings.cbo_COM.Text
 		SerialPort1.BaudRate = CInt(frm_Settings.cbo_Baudrate.Text)
@@ -50,15 +50,15 @@ Friend Class frm_Main
 		'Port öffnen
 		SerialPort1.Open()
 		' The lamp turns green only if Open succeeded, because any failure has already jumped to
-		' L1.
+		' Fehler.
 		PIC_COM.BackColor = System.Drawing.Color.Lime
-L0:
+Ende:
         Exit Sub
 
-L1: 'Fehler angezeigt wird ist wie folgt
+Fehler: 'Fehler angezeigt wird ist wie folgt
 		MsgBox("Die RS-232 Schnittstelle der Software ist bereits geöffnet, oder es liegt ein Fehler vor!", MsgBoxStyle.Exclamation, "Schnittstellenfehler")
-        ' Resume clears the pending error before leaving through L0.
-        Resume L0
+        ' Resume clears the pending error before leaving through Ende.
+        Resume Ende
     End Sub
 	Private Sub cmd_Close_Port_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmd_Close_Port.Click
 		Dim Antwort As MsgBoxResult
